@@ -4,6 +4,21 @@ Partial Class FrmCSH
 
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnCancel = New System.Windows.Forms.Button()
+        '
+        'btnCancel
+        '
+        Me.btnCancel.Location = New System.Drawing.Point(100, 40)
+        Me.btnCancel.Text = "取消"
+        '
+        'FrmCSH
+        '
+        Me.ClientSize = New System.Drawing.Size(280, 100)
+        Me.Controls.Add(Me.btnCancel)
+    End Sub
+
     Friend WithEvents gboBox As System.Windows.Forms.GroupBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents btnHYXX As System.Windows.Forms.Button

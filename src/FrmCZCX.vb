@@ -15,6 +15,17 @@ Public Class FrmCZCX
     Private strDate3 As String
     Private strDate4 As String
 
+    Private Sub FrmCZCX_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        dtYE = pubDb.GetTable("SELECT hykh 卡号, xm 姓名, ye 余额 FROM hyxx ORDER BY hykh")
+        dtCZ = pubDb.GetTable("SELECT hykh 卡号, je 充值金额, rq 充值时间, czy 操作员 FROM czjl ORDER BY rq")
+        dtXF = pubDb.GetTable("SELECT hykh 卡号, je 消费金额, rq 消费时间, czy 操作员 FROM xfjl ORDER BY rq")
+        dttk = pubDb.GetTable("SELECT hykh 卡号, je 退款金额, rq 退款时间, czy 操作员 FROM tkjl ORDER BY rq")
+        dgvYE.DataSource = dtYE
+        dgvCZ.DataSource = dtCZ
+        dgvXF.DataSource = dtXF
+        dgvTK.DataSource = dttk
+    End Sub
+
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
@@ -59,8 +70,8 @@ Public Class FrmCZCX
     Private Sub btnOut_tk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOut_tk.Click
         Call dgvCopy(dgvTK)
     End Sub
-    Private Sub btnCD_CZ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        txtKH_ye.Focus()
+    Private Sub btnCD_CZ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCD_CZ.Click
+        txtKH_cz.Focus()
     End Sub
 
     ''' <summary>

@@ -3,6 +3,79 @@ Partial Class FrmHYCZ
     Inherits System.Windows.Forms.Form
 
     Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.grbHYXX = New System.Windows.Forms.GroupBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.txtIC = New System.Windows.Forms.TextBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.cboSex = New System.Windows.Forms.ComboBox()
+        Me.Tab = New System.Windows.Forms.TabControl()
+        Me.TabHYCZ = New System.Windows.Forms.TabPage()
+        Me.dgvCZJL = New System.Windows.Forms.DataGridView()
+        Me.pnlLeft_cz = New System.Windows.Forms.Panel()
+        Me.btnCancel = New System.Windows.Forms.Button()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.TabHYXF = New System.Windows.Forms.TabPage()
+        Me.btnClose_xf = New System.Windows.Forms.Button()
+        '
+        'grbHYXX
+        '
+        Me.grbHYXX.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label1, Me.txtIC, Me.Label7, Me.cboSex})
+        Me.grbHYXX.Dock = System.Windows.Forms.DockStyle.Top
+        Me.grbHYXX.Height = 55
+        Me.grbHYXX.Text = "会员信息"
+        Me.Label1.Location = New System.Drawing.Point(10, 25)
+        Me.Label1.Text = "卡号"
+        Me.Label1.Width = 40
+        Me.txtIC.Location = New System.Drawing.Point(50, 22)
+        Me.txtIC.Width = 150
+        Me.Label7.Location = New System.Drawing.Point(220, 25)
+        Me.Label7.Text = "性别"
+        Me.Label7.Width = 40
+        Me.cboSex.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboSex.Items.AddRange(New Object() {"男", "女"})
+        Me.cboSex.Location = New System.Drawing.Point(260, 22)
+        Me.cboSex.Width = 60
+        '
+        'Tab
+        '
+        Me.Tab.Controls.Add(Me.TabHYCZ)
+        Me.Tab.Controls.Add(Me.TabHYXF)
+        Me.Tab.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'TabHYCZ
+        '
+        Me.TabHYCZ.Controls.Add(Me.dgvCZJL)
+        Me.TabHYCZ.Controls.Add(Me.pnlLeft_cz)
+        Me.TabHYCZ.Text = "会员充值"
+        Me.dgvCZJL.AllowUserToAddRows = False
+        Me.dgvCZJL.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvCZJL.ReadOnly = True
+        Me.pnlLeft_cz.Controls.Add(Me.btnCancel)
+        Me.pnlLeft_cz.Controls.Add(Me.btnClose)
+        Me.pnlLeft_cz.Dock = System.Windows.Forms.DockStyle.Top
+        Me.pnlLeft_cz.Height = 35
+        Me.btnCancel.Location = New System.Drawing.Point(5, 5)
+        Me.btnCancel.Text = "取消"
+        Me.btnClose.Location = New System.Drawing.Point(85, 5)
+        Me.btnClose.Text = "关闭"
+        '
+        'TabHYXF
+        '
+        Me.TabHYXF.Controls.Add(Me.btnClose_xf)
+        Me.TabHYXF.Text = "会员消费"
+        Me.btnClose_xf.Location = New System.Drawing.Point(5, 5)
+        Me.btnClose_xf.Text = "关闭"
+        '
+        'FrmHYCZ
+        '
+        Me.ClientSize = New System.Drawing.Size(650, 420)
+        Me.Controls.Add(Me.Tab)
+        Me.Controls.Add(Me.grbHYXX)
+        Me.Text = "会员充值消费"
+    End Sub
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents txtCZJE As System.Windows.Forms.TextBox
     Friend WithEvents lblID As System.Windows.Forms.Label

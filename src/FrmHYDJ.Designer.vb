@@ -5,6 +5,33 @@ Partial Class FrmHYDJ
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Tools = New System.Windows.Forms.ToolStrip()
+        Me.tsbExcel = New System.Windows.Forms.ToolStripButton()
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton()
+        Me.dgvInfo = New System.Windows.Forms.DataGridView()
+        '
+        'Tools
+        '
+        Me.Tools.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbExcel, Me.tsbClose})
+        Me.tsbExcel.Text = "Excel"
+        Me.tsbClose.Text = "关闭"
+        '
+        'dgvInfo
+        '
+        Me.dgvInfo.AllowUserToAddRows = False
+        Me.dgvInfo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvInfo.ReadOnly = True
+        '
+        'FrmHYDJ
+        '
+        Me.ClientSize = New System.Drawing.Size(700, 450)
+        Me.Controls.Add(Me.dgvInfo)
+        Me.Controls.Add(Me.Tools)
+        Me.Text = "会员登记"
+    End Sub
+
     Friend WithEvents Tools As System.Windows.Forms.ToolStrip
     Friend WithEvents tsbAdd As System.Windows.Forms.ToolStripButton
     Friend WithEvents tsbEdit As System.Windows.Forms.ToolStripButton

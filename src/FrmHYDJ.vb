@@ -19,12 +19,17 @@ Public Class FrmHYDJ
 
     Dim strLX As String
 
+    Private Sub FrmHYDJ_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        dtHY = pubDb.GetTable("SELECT hykh 会员卡号, xm 姓名, xb 性别, dh 电话, ye 余额, jf 积分, zt 状态 FROM hyxx ORDER BY hykh")
+        dgvInfo.DataSource = dtHY
+    End Sub
+
     Private Sub tsbClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbClose.Click
         Me.Close()
     End Sub
 
 
-    Private Sub tsbCopy_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tsbCopy_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbExcel.Click
         dgvCopy(dgvInfo)
 
     End Sub

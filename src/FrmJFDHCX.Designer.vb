@@ -14,6 +14,38 @@ Partial Class FrmJFDHCX
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.btnCopy = New System.Windows.Forms.Button()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.dgvInfo = New System.Windows.Forms.DataGridView()
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.btnCopy)
+        Me.GroupBox1.Controls.Add(Me.btnClose)
+        Me.GroupBox1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupBox1.Height = 55
+        Me.btnCopy.Location = New System.Drawing.Point(10, 20)
+        Me.btnCopy.Text = "复制"
+        Me.btnClose.Location = New System.Drawing.Point(95, 20)
+        Me.btnClose.Text = "关闭"
+        '
+        'dgvInfo
+        '
+        Me.dgvInfo.AllowUserToAddRows = False
+        Me.dgvInfo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvInfo.ReadOnly = True
+        '
+        'FrmJFDHCX
+        '
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.dgvInfo)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Text = "积分兑换查询"
+    End Sub
+
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents dgvInfo As System.Windows.Forms.DataGridView
     Friend WithEvents btnClose As System.Windows.Forms.Button

@@ -2,6 +2,11 @@ Imports System.Data.SqlClient
 Public Class FrmJFDHCX
     Private dt As DataTable
 
+    Private Sub FrmJFDHCX_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        dt = pubDb.GetTable("SELECT hykh 卡号, jp 兑换品, sl 数量, jf 积分, rq 日期, czy 操作员 FROM jfdh ORDER BY rq")
+        dgvInfo.DataSource = dt
+    End Sub
+
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub

@@ -2,11 +2,16 @@ Imports System.Data.SqlClient
 Public Class FrmJFMX
     Private dt As DataTable
 
+    Private Sub FrmJFMX_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        dt = pubDb.GetTable("SELECT hykh 卡号, jf 积分, rq 日期, sm 说明 FROM jfmx ORDER BY rq")
+        dgvInfo.DataSource = dt
+    End Sub
+
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
-    Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
         dgvCopy(dgvInfo)
     End Sub
 

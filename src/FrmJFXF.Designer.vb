@@ -14,6 +14,23 @@ Partial Class FrmJFXF
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.tslSave = New System.Windows.Forms.ToolStrip()
+        Me.tsbCancel = New System.Windows.Forms.ToolStripButton()
+        '
+        'tslSave
+        '
+        Me.tslSave.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbCancel})
+        Me.tsbCancel.Text = "取消"
+        '
+        'FrmJFXF
+        '
+        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.Controls.Add(Me.tslSave)
+        Me.Text = "积分兑换"
+    End Sub
+
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox

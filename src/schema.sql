@@ -1,0 +1,27 @@
+-- 会员管理系统 数据库结构 (MariaDB)。载入即重建全部表。
+SET NAMES utf8mb4;
+DROP TABLE IF EXISTS hyxx, czjl, xfjl, tkjl, jfmx, jfdh, users, xtrz, sjzd, xtsz;
+-- 会员: 卡号, 姓名, 性别, 电话, 余额, 积分, 状态
+CREATE TABLE hyxx (hykh VARCHAR(20) PRIMARY KEY, xm VARCHAR(50) NOT NULL, xb VARCHAR(2), dh VARCHAR(30),
+  ye DECIMAL(12,2) NOT NULL DEFAULT 0, jf DECIMAL(12,2) NOT NULL DEFAULT 0, zt VARCHAR(10) NOT NULL DEFAULT '正常');
+-- 充值、消费、退款记录
+CREATE TABLE czjl (id INT AUTO_INCREMENT PRIMARY KEY, hykh VARCHAR(20) NOT NULL, je DECIMAL(12,2) NOT NULL,
+  rq DATETIME NOT NULL, czy VARCHAR(20));
+CREATE TABLE xfjl LIKE czjl;
+CREATE TABLE tkjl LIKE czjl;
+-- 积分明细、积分兑换
+CREATE TABLE jfmx (id INT AUTO_INCREMENT PRIMARY KEY, hykh VARCHAR(20) NOT NULL, jf DECIMAL(12,2) NOT NULL,
+  rq DATETIME NOT NULL, sm VARCHAR(100));
+CREATE TABLE jfdh (id INT AUTO_INCREMENT PRIMARY KEY, hykh VARCHAR(20) NOT NULL, jp VARCHAR(50) NOT NULL,
+  sl INT NOT NULL, jf DECIMAL(12,2) NOT NULL, rq DATETIME NOT NULL, czy VARCHAR(20));
+-- 操作员: 编号, 姓名, 密码, 权限
+CREATE TABLE users (yhbh VARCHAR(20) PRIMARY KEY, yhmc VARCHAR(50) NOT NULL, mm VARCHAR(50) NOT NULL,
+  qx VARCHAR(200) NOT NULL DEFAULT '');
+-- 操作日志: 时间, 操作员编号, 内容
+CREATE TABLE xtrz (id INT AUTO_INCREMENT PRIMARY KEY, sj DATETIME NOT NULL, yhbh VARCHAR(20) NOT NULL,
+  nr VARCHAR(200) NOT NULL);
+-- 数据字典: 类别, 值
+CREATE TABLE sjzd (lb VARCHAR(50) NOT NULL, z VARCHAR(100) NOT NULL, PRIMARY KEY (lb, z));
+-- 系统设置 (提示设置保存在 mc = '提示')
+CREATE TABLE xtsz (mc VARCHAR(20) PRIMARY KEY, z VARCHAR(500) NOT NULL);
+INSERT INTO users (yhbh, yhmc, mm, qx) VALUES ('001', '管理员', '123', '全部');
