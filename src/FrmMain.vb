@@ -81,7 +81,7 @@ Partial Public Class FrmMain
     ''' touched, so Startup always precedes form setup.
     ''' </summary>
     Shared Sub New()
-        ZalbeRa.Startup()
+        Program.Startup()
     End Sub
 
     Private Sub FrmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -3,7 +3,7 @@ Imports System.Configuration
 ''' <summary>
 ''' 程序启动：打开设置中的会员数据库，并取本工作站的操作员编号。
 ''' </summary>
-Public Class ZalbeRa
+Public Class Program
     Public Shared Sub Startup()
         pubDb = New Database(ConfigurationManager.ConnectionStrings("hyglxt").ConnectionString)
         userNo = ConfigurationManager.AppSettings("userNo")
