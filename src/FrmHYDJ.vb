@@ -29,7 +29,7 @@ Public Class FrmHYDJ
     End Sub
 
 
-    Private Sub tsbCopy_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbExcel.Click
+    Private Sub tsbExcel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbExcel.Click
         dgvCopy(dgvInfo)
 
     End Sub

@@ -25,7 +25,7 @@ Public Class FrmJFDHCX
     ''' <summary>
     ''' Fires after every row repaint, so dgvNo can draw that row's number on top of it.
     ''' </summary>
-    Private Sub dgvFJJL_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles dgvInfo.RowPostPaint
+    Private Sub dgvInfo_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles dgvInfo.RowPostPaint
         dgvNo(dgvInfo, e)
     End Sub
 End Class

@@ -19,7 +19,7 @@ Public Class FrmJFMX
     ''' Row numbers are drawn on each paint rather than stored, so every repainted row gets its
     ''' number again.
     ''' </summary>
-    Private Sub dgvFJJL_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles dgvInfo.RowPostPaint
+    Private Sub dgvInfo_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles dgvInfo.RowPostPaint
         dgvNo(dgvInfo, e)
     End Sub
 
