@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' 主窗口：启动、菜单、工具栏与三棵树（J1–J11）。
+''' 主窗口：启动、菜单、工具栏与三棵树。
 ''' </summary>
 Public Class MainWindowTests
     Inherits FormTest

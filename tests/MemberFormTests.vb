@@ -1,5 +1,5 @@
 ''' <summary>
-''' 会员与系统窗体：FrmCSH、FrmCreatDb、FrmHYCZ、FrmHYDJ、FrmJFXF（J12、J13、J15、J16、J19）。
+''' 会员与系统窗体：FrmCSH、FrmCreatDb、FrmHYCZ、FrmHYDJ、FrmJFXF。
 ''' </summary>
 Public Class MemberFormTests
     Inherits FormTest

@@ -1,5 +1,5 @@
 ''' <summary>
-''' 查询窗体：FrmCZCX、FrmJFMX、FrmJFDHCX（J14、J17、J18）。
+''' 查询窗体：FrmCZCX、FrmJFMX、FrmJFDHCX。
 ''' </summary>
 Public Class QueryFormTests
     Inherits FormTest
