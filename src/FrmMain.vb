@@ -165,8 +165,9 @@ Partial Public Class FrmMain
             If dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
             Dim ds As New DataSet("hyglxt")
             For Each row As DataRow In pubDb.GetTable("SHOW TABLES").Rows
-                ds.Tables.Add(pubDb.GetTable("SELECT * FROM `" & row(0) & "`"))
-                ds.Tables(ds.Tables.Count - 1).TableName = row(0)
+                Dim dt As DataTable = pubDb.GetTable("SELECT * FROM `" & row(0) & "`")
+                dt.TableName = row(0)
+                ds.Tables.Add(dt)
             Next
             ds.WriteXml(dlg.FileName, XmlWriteMode.WriteSchema)
         End Using

@@ -45,9 +45,10 @@ Public Class QueryFormTests
         Dim frm As Form = frmMain.ActiveMdiChild
         Dim dgv As DataGridView = frm.Controls.OfType(Of DataGridView).Single
         Assert.That(dgv.Rows.Count, [Is].EqualTo(1))
-        frm.Controls.OfType(Of GroupBox).Single.Controls.OfType(Of Button).First(Function(b) b.Text = "复制").PerformClick()
+        Dim buttons = frm.Controls.OfType(Of GroupBox).Single.Controls.OfType(Of Button)
+        buttons.First(Function(b) b.Text = "复制").PerformClick()
         Assert.That(Clipboard.GetText, Does.StartWith("卡号	").And.Contains("A01"))
-        frm.Controls.OfType(Of GroupBox).Single.Controls.OfType(Of Button).First(Function(b) b.Text = "关闭").PerformClick()
+        buttons.First(Function(b) b.Text = "关闭").PerformClick()
         Assert.That(frm.IsDisposed)
         Assert.That(pubDb.GetTable("SELECT * FROM xtrz WHERE yhbh = @p0 AND nr = @p1", userNo, strLog).Rows.Count, [Is].EqualTo(1))
     End Sub
